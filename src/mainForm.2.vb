@@ -24,6 +24,22 @@ Partial Public Class mainForm
     Friend WithEvents lblFormat As System.Windows.Forms.Label
 
 
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+        ' Six columns: width, height, quality, resolution, file type, output folder.
+        For i As Integer = 0 To 5
+            Me.lstFormat.Columns.Add(String.Empty, 80, HorizontalAlignment.Left)
+        Next
+        Talbeno.IsLicense = Talbeno.IsValidLicense(Talbeno.GetRegLicense())
+        SetUICulture(Talbeno.GetRegLangue())
+
+    End Sub
+
     ' changement de langue 
     Private Function SetUICulture(ByVal sCulture As String) As Boolean
 
@@ -112,8 +128,15 @@ Partial Public Class mainForm
     End Function
 
 
-    Private Sub btnQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitter.Click
+    Private Sub btnQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitter.Click, mnuQuitter.Click
         Me.Close()
+    End Sub
+
+    Private Sub mnuFrancais_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFrancais.Click, mnuAnglais.Click
+        Dim sLangue As String = IIf(sender Is mnuFrancais, "fr", "en")
+        If SetUICulture(sLangue) Then
+            Talbeno.SetRegLangue(sLangue)
+        End If
     End Sub
 
     Private Sub mnuEnregistrer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEnregistrer.Click
@@ -131,7 +154,7 @@ Partial Public Class mainForm
         System.Diagnostics.Process.Start("http://www.vendor.example/" & Talbeno.GetRegLangue() & "/product/eir/")
     End Sub
 
-    Private Sub mainForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mainForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' The trial notice is shown whenever Talbeno.IsLicense is False.
         lblTrial.Visible = Not Talbeno.IsLicense
     End Sub
