@@ -144,7 +144,7 @@ Partial Public Class mainForm
         dlgS.ShowDialog(Me)
     End Sub
 
-    Private Sub mnuApropos_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mnuApropos_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuApropos.Click
         Dim dlgA As New APropos()
         dlgA.ShowDialog(Me)
     End Sub
