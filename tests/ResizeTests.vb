@@ -24,7 +24,7 @@ Public Class ResizeTests
         Talbeno.SetRegLangue(sLangueAvant)
     End Sub
 
-    Private Sub Image(ByVal sNom As String, ByVal iLargeur As Integer, ByVal iHauteur As Integer, ByVal fmt As ImageFormat)
+    Private Sub FaireImage(ByVal sNom As String, ByVal iLargeur As Integer, ByVal iHauteur As Integer, ByVal fmt As ImageFormat)
         Using bmp As New Bitmap(iLargeur, iHauteur)
             bmp.Save(Path.Combine(sDossier, sNom), fmt)
         End Using
@@ -38,7 +38,7 @@ Public Class ResizeTests
     End Sub
 
     Private Sub VerifImage(ByVal sFichier As String, ByVal oTaille As Size, ByVal fmt As ImageFormat)
-        Using img As Image = System.Drawing.Image.FromFile(sFichier)
+        Using img As Image = Image.FromFile(sFichier)
             Assert.Equal(oTaille, img.Size)
             Assert.Equal(fmt.Guid, img.RawFormat.Guid)
         End Using
@@ -81,8 +81,8 @@ Public Class ResizeTests
 
     <Fact>
     Public Sub ValiderWritesEachPictureAtEachRowsSizeTypeAndName()
-        Image("a.png", 200, 100, ImageFormat.Png)
-        Image("b.jpg", 100, 200, ImageFormat.Jpeg)
+        FaireImage("a.png", 200, 100, ImageFormat.Png)
+        FaireImage("b.jpg", 100, 200, ImageFormat.Jpeg)
         File.WriteAllText(Path.Combine(sDossier, "notes.txt"), "pas une image")
         Dim sRenommes As String = Path.Combine(sDossier, "renommes")
         frm.txtInPath.Text = sDossier
@@ -125,7 +125,7 @@ Public Class ResizeTests
 
     <Fact>
     Public Sub ValiderWithAnEmptyListIsRefused()
-        Image("a.png", 20, 10, ImageFormat.Png)
+        FaireImage("a.png", 20, 10, ImageFormat.Png)
         frm.txtInPath.Text = sDossier
         frm.btnValider.PerformClick()
         Assert.NotEqual("", frm.ep.GetError(frm.lstFormat))
