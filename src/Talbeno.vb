@@ -120,7 +120,7 @@ Module Talbeno
         Dim regKey As Microsoft.Win32.RegistryKey
         Dim sKey As String
 
-        regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(_sRegSoft, True)
+        regKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(_sRegSoft, False)
         If regKey Is Nothing Then
             regKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(_sRegSoft)
         End If
