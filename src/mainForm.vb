@@ -75,7 +75,6 @@ Partial Public Class mainForm
             mnuLangue.Text = rsRes.GetString("mnuLangue.Text")
             mnuFrancais.Text = rsRes.GetString("mnuFrancais.Text")
             mnuAnglais.Text = rsRes.GetString("mnuAnglais.Text")
-            mnuApropos.Text = rsRes.GetString("mnuApropos.Text")
             mnuAcheter.Text = rsRes.GetString("mnuAcheter.Text")
             ' Uses the "mnuAide.Text" key, so both help entries show the same caption.
             mnuAide2.Text = rsRes.GetString("mnuAide.Text")
